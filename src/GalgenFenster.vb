@@ -6,7 +6,7 @@ Public Class GalgenFenster
     Private Sub GalgenFenster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Zeile As Integer
 
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\wortschatz.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/wortschatz.ini"
         Zeile = Zufallszahl(0, 23983)
         ' The key is padded to five digits, so 42 becomes "Wort00042". If the entry is missing,
         ' the word is empty and the first guess ends the round with points.

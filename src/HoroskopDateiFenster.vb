@@ -35,7 +35,7 @@ Public Class HoroskopDateiFenster
         InArbeit = True
         ' DirectoryPath is the folder the program runs from. The file therefore goes into its data
         ' subfolder whatever the current working directory is.
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\Horoskop.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/Horoskop.ini"
         ' The work is spread over timer ticks, one entry per tick, instead of running in a loop.
         ' This lets the window repaint and the progress bar move between writes. With the
         ' designer's interval of 30 ms, the 12288 ticks take about 12288 × 0.03 ≈ 369 seconds,

@@ -14,7 +14,7 @@ Public Class KampfFenster
     Private Sub KampfFenster_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim Zaehler As Integer
         Dim SNR As String
-        Me.Ini.Pfad = My.Application.Info.DirectoryPath & "\data\charaktere.ini"
+        Me.Ini.Pfad = My.Application.Info.DirectoryPath & "/data/charaktere.ini"
 
         Zaehler = 0
         Runde = 0
@@ -36,15 +36,15 @@ Public Class KampfFenster
                     Case 1
                         PictureBox1.Visible = True
                         PictureBox1.Tag = SNR
-                        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                     Case 2
                         PictureBox2.Visible = True
                         PictureBox2.Tag = SNR
-                        PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                     Case 3
                         PictureBox3.Visible = True
                         PictureBox3.Tag = SNR
-                        PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                 End Select
             End If
         Next
@@ -60,15 +60,15 @@ Public Class KampfFenster
                     Case 4
                         PictureBox6.Visible = True
                         PictureBox6.Tag = SNR
-                        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                     Case 5
                         PictureBox5.Visible = True
                         PictureBox5.Tag = SNR
-                        PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                     Case 6
                         PictureBox4.Visible = True
                         PictureBox4.Tag = SNR
-                        PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & SNR & ".ico")
+                        PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & SNR & ".ico")
                 End Select
             End If
         Next

@@ -6,7 +6,7 @@ Public Class MatheFenster
     Private Sub MatheFenster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Wert, Maximum As Integer
 
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\mathematik.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/mathematik.ini"
 
         Maximum = Val(Ini.WertLesen("Aufgaben", "Max", "", 1024))
         Wert = Zufallszahl(1, Maximum)

@@ -23,7 +23,7 @@ Public Class MemoryFenster
                 Loop Until Karten(ZufallBild).Tag = ""
                 Karten(ZufallBild).Visible = True
                 Karten(ZufallBild).Enabled = True
-                Karten(ZufallBild).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\deckblätter\memory.png")
+                Karten(ZufallBild).Image = Image.FromFile(My.Application.Info.DirectoryPath & "/deckblätter/memory.png")
                 Karten(ZufallBild).Tag = ListBox1.Items(Zufall - 1)
             Next
             ' Removing the used path means no picture is dealt twice; the folder needs at least 12
@@ -99,8 +99,8 @@ Public Class MemoryFenster
 
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         Timer3.Enabled = False
-        Karten(Index).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\deckblätter\memory.png")
-        Karten(Aufgedeckt).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\deckblätter\memory.png")
+        Karten(Index).Image = Image.FromFile(My.Application.Info.DirectoryPath & "/deckblätter/memory.png")
+        Karten(Aufgedeckt).Image = Image.FromFile(My.Application.Info.DirectoryPath & "/deckblätter/memory.png")
         Aufgedeckt = 0
         For i = 1 To 24 : Karten(i).Enabled = True : Next
     End Sub
@@ -121,15 +121,16 @@ Public Class MemoryFenster
                 AddHandler Karten(i).Click, AddressOf KarteAufdecken
                 Controls.Add(Karten(i))
             Next
+            Geladen = True
         End If
 
         For i = 1 To 24
             Karten(i).Enabled = True
-            Karten(i).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\deckblätter\memory.png")
+            Karten(i).Image = Image.FromFile(My.Application.Info.DirectoryPath & "/deckblätter/memory.png")
         Next
 
         ListBox1.Items.Clear()
-        For Each Pfad In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\memory")
+        For Each Pfad In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "/memory")
             ListBox1.Items.Add(Pfad)
         Next
 

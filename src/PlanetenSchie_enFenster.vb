@@ -28,7 +28,7 @@ Public Class PlanetenSchießenFenster
             Geladen = True
         End If
         For I = 1 To 8
-            Ziele(I).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\planeten\planet" & I & ".ico")
+            Ziele(I).Image = Image.FromFile(My.Application.Info.DirectoryPath & "/planeten/planet" & I & ".ico")
             Ziele(I).Visible = True
             Ziele(I).Left = Hauptfenster.PlanetenKoordinate(I, "Left")
             Ziele(I).Top = Hauptfenster.PlanetenKoordinate(I, "Top")
@@ -66,7 +66,7 @@ Public Class PlanetenSchießenFenster
         If Munition = 0 Then 'Wenn nicht mehr geschossen werden kann, wird ignoriert
             Return
         End If
-        Dim AbstandZumZiel As Integer = CInt(Math.Sqrt((Cursor.Position.X - (Ziele(Ziel).Left + (Ziele(Ziel).Width / 2))) ^ 2 + (Cursor.Position.Y - (Ziele(Ziel).Top + (Ziele(Ziel).Height / 2))) ^ 2))
+        Dim AbstandZumZiel As Integer = CInt(Math.Sqrt((PointToClient(Cursor.Position).X - (Ziele(Ziel).Left + (Ziele(Ziel).Width / 2))) ^ 2 + (PointToClient(Cursor.Position).Y - (Ziele(Ziel).Top + (Ziele(Ziel).Height / 2))) ^ 2))
         ' Score falls linearly with distance, e.g. Width 700 and distance 350 give 100 - 50 = 50
         ' points. Distances beyond Width subtract points.
         Punkte = CInt(Punkte + 100 - (100 / Width) * AbstandZumZiel)

@@ -11,10 +11,10 @@ Public Class SchätzenFenster
         ComboBox1.Enabled = True
 
         Label3.Text = ZahlZuSternzeichen(Zahl1)
-        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & ZahlZuSternzeichen(Zahl1) & ".ico")
+        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & ZahlZuSternzeichen(Zahl1) & ".ico")
 
         Label4.Text = ZahlZuSternzeichen(Zahl2)
-        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & ZahlZuSternzeichen(Zahl2) & ".ico")
+        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & ZahlZuSternzeichen(Zahl2) & ".ico")
 
         Label2.Text = ""
         Label7.Text = ""
@@ -37,7 +37,7 @@ Public Class SchätzenFenster
         Dim Rueckgabe, Differenz As Integer
         Dim Zaehler As Double
 
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\charaktere.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/charaktere.ini"
         ' A missing entry gives empty text, which Val counts as 0.
         Label2.Text = Ini.WertLesen(ZahlZuSternzeichen(Zahl1), ZahlZuSternzeichen(Zahl2), "", 1024)
         Label7.Text = Ini.WertLesen(ZahlZuSternzeichen(Zahl2), ZahlZuSternzeichen(Zahl1), "", 1024)

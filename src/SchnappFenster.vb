@@ -116,7 +116,7 @@ Public Class SchnappFenster
     End Select
     ' The file name is the shape word plus the colour word. For example, S1 = 2 and FS1 = 1 load
     ' KreisBlau.emf from the schnappen folder beside the program.
-    PictureBox7.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\schnappen\" & SBild & ".emf")
+    PictureBox7.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/schnappen/" & SBild & ".emf")
 
     SBild = ""                      'Bildname aus Form und Farbe
     Select Case S2                  'Form des Symbols
@@ -143,7 +143,7 @@ Public Class SchnappFenster
       Case 5
         SBild = SBild & "Rot"
     End Select
-    PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\schnappen\" & SBild & ".emf")
+    PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/schnappen/" & SBild & ".emf")
 
 
     '=== Lösung
@@ -169,7 +169,7 @@ Public Class SchnappFenster
     If Formen(2) And Formen(3) And Farben(3) And Farben(5) Then Lösung = 3
     If Formen(2) And Formen(3) And Farben(4) And Farben(5) Then Lösung = 2
     If Formen(2) And Formen(4) And Farben(1) And Farben(3) Then Lösung = 1
-    If Formen(2) And Formen(4) And Farben(1) And Farben(5) Then Lösung = 3
+    If Formen(2) And Formen(4) And Farben(1) And Farben(5) Then Lösung = 2
     If Formen(2) And Formen(4) And Farben(3) And Farben(5) Then Lösung = 4
     If Formen(2) And Formen(5) And Farben(1) And Farben(3) Then Lösung = 3
     If Formen(2) And Formen(5) And Farben(1) And Farben(4) Then Lösung = 2

@@ -47,7 +47,7 @@ Public Class TrioFenster
             Zahlenkarten(I).Width = 42
             Zahlenkarten(I).Height = 42
             Zahlenkarten(I).TextAlign = ContentAlignment.MiddleCenter
-            Zahlenkarten(I).Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\rahmen\" & RahmenFarbe(Zz) & ".bmp")
+            Zahlenkarten(I).Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "/rahmen/" & RahmenFarbe(Zz) & ".bmp")
             ' KartenKlick reads this digit back from Text with Val, so the card text must stay the
             ' bare number.
             Zahlenkarten(I).Text = Zf

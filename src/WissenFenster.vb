@@ -10,7 +10,7 @@ Public Class WissenFenster
     Private MaxFragen As Integer
 
     Private Sub WissenFenster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\allgemeinwissen.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/allgemeinwissen.ini"
         MaxFragen = Val(Ini.WertLesen("Fragen", "Max", "", 1024))
         ' Zufällige Frage auswählen:
         FrageNr = Zufallszahl(1, MaxFragen)

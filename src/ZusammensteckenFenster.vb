@@ -14,7 +14,7 @@ Public Class ZusammensteckenFenster
         ComboBox1.Text = "Zufälliges Sternzeichen"
         ComboBox1.Enabled = True
         Label3.Text = "Ihr Sternzeichen:" & vbCrLf & Sternzeichen(SpielerNr)
-        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & Sternzeichen(SpielerNr) & ".ico")
+        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & Sternzeichen(SpielerNr) & ".ico")
         Label2.Text = ""
         Label7.Text = ""
         Label4.Text = ""
@@ -29,7 +29,7 @@ Public Class ZusammensteckenFenster
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim TnNr As Integer, i As Integer, zz As Integer, cp(10) As Boolean
-        Ini.Pfad = My.Application.Info.DirectoryPath & "\data\charaktere.ini"
+        Ini.Pfad = My.Application.Info.DirectoryPath & "/data/charaktere.ini"
         TnNr = 0
         ' Disabled after one pick so points are drawn only once.
         ComboBox1.Enabled = False
@@ -47,7 +47,7 @@ Public Class ZusammensteckenFenster
             Me.Sternzeichen(0) = ZahlZuSternzeichen(zz)
             Label4.Text = "Zufälliges Sternzeichen: " & vbCrLf & Me.Sternzeichen(0)
         End If
-        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\generatoren\" & Sternzeichen(TnNr) & ".ico")
+        PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & Sternzeichen(TnNr) & ".ico")
         PictureBox6.Visible = True
         ' Each direction is read separately, with the section as one sign and the key as the
         ' other.
