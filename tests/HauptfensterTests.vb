@@ -11,4 +11,43 @@ Public Class HauptfensterTests
             Assert.Equal("0000000000", Punkte(Fenster))
         End Using
     End Sub
+
+    <Fact>
+    Sub ZeigtEinenSpruchZumSternzeichenDesSpielers()
+        Using Fenster = Hauptfenster("Anna", "Widder")
+            Dim Zeilen = Fenster.Label1.Text.Split({vbCrLf}, StringSplitOptions.None)
+            Assert.Equal("Widder:", Zeilen(0))
+            Assert.NotEqual("", Zeilen(1))
+            Assert.Contains(IO.File.ReadLines(Ordner() & "/data/Horoskop.ini").Take(1025), Function(Z) Z.EndsWith("=" & Zeilen(1)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Without a horoscope file, the main window's start shows the horoscope window until it has
+    ''' written the last saying; here it starts at Fische's last four.
+    ''' </summary>
+    <Fact>
+    Sub ErsterStartSchreibtDieHoroskopDatei()
+        Dim Ini As New IniDatei With {.Pfad = Ordner() & "/data/Horoskop.ini"}
+        Dim Horoskop As HoroskopDateiFenster = Nothing
+        IO.File.Delete(Ini.Pfad)
+        Using Takt As New Timer With {.Interval = 20}
+            AddHandler Takt.Tick,
+                Sub()
+                    For Each Offen As Form In Application.OpenForms
+                        If Horoskop Is Nothing AndAlso TypeOf Offen Is HoroskopDateiFenster Then Horoskop = Offen
+                    Next
+                    If Horoskop Is Nothing Then Exit Sub
+                    Takt.Stop()
+                    FeldSetzen(Horoskop, "SternZeichenZahl", 12)
+                    FeldSetzen(Horoskop, "HoroskopZahl", 1019)
+                End Sub
+            Takt.Start()
+            Orakel.My.MyProject.Forms.Hauptfenster.Show()
+        End Using
+        Orakel.My.MyProject.Forms.Hauptfenster.Dispose()
+        Assert.True(Horoskop.IsDisposed Or Not Horoskop.Visible)
+        Assert.NotEqual("", Ini.WertLesen("Fische", "Deutung1023", "", 1024))
+        IO.File.Delete(Ini.Pfad)
+    End Sub
 End Class

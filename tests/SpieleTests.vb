@@ -21,8 +21,8 @@ Public Class SpieleTests
         Gewinnen(Of FalleFenster)(1,
             Sub(F)
                 Dim Stöpsel As Label() = Feld(F, "ZahlenStöpsel")
-                For Zahl = 1 To 20
-                    F.StöpselKlick(Stöpsel.First(Function(S) S IsNot Nothing AndAlso S.Tag = Zahl), EventArgs.Empty)
+                For Each Nächster In Stöpsel.Skip(1).OrderBy(Function(S) CInt(S.Tag))
+                    F.StöpselKlick(Nächster, EventArgs.Empty)
                 Next
             End Sub)
     End Sub
