@@ -31,18 +31,12 @@ Public Class HauptfensterTests
         Dim Ini As New IniDatei With {.Pfad = Ordner() & "/data/Horoskop.ini"}
         Dim Horoskop As HoroskopDateiFenster = Nothing
         IO.File.Delete(Ini.Pfad)
-        Using Takt As New Timer With {.Interval = 20}
-            AddHandler Takt.Tick,
-                Sub()
-                    For Each Offen As Form In Application.OpenForms
-                        If Horoskop Is Nothing AndAlso TypeOf Offen Is HoroskopDateiFenster Then Horoskop = Offen
-                    Next
-                    If Horoskop Is Nothing Then Exit Sub
-                    Takt.Stop()
-                    FeldSetzen(Horoskop, "SternZeichenZahl", 12)
-                    FeldSetzen(Horoskop, "HoroskopZahl", 1019)
-                End Sub
-            Takt.Start()
+        Using Takt = Sobald(Of HoroskopDateiFenster)(
+                Sub(F)
+                    Horoskop = F
+                    FeldSetzen(F, "SternZeichenZahl", 12)
+                    FeldSetzen(F, "HoroskopZahl", 1019)
+                End Sub)
             Orakel.My.MyProject.Forms.Hauptfenster.Show()
         End Using
         Orakel.My.MyProject.Forms.Hauptfenster.Dispose()

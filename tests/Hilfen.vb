@@ -61,24 +61,32 @@ Module Hilfen
     ''' </summary>
     Function Spielen(Of T As Form)(Fenster As Hauptfenster, Nr As Integer, Zug As Action(Of T)) As T
         Dim Spiel As T = Nothing
+        Fenster.ListBox2.SelectedIndex = Nr
+        Using Meldungen = MeldungenSchließen(), Takt = Sobald(Of T)(
+                Sub(F)
+                    Spiel = F
+                    Zug(F)
+                    F.Close()
+                End Sub)
+            Fenster.Button2.PerformClick()
+        End Using
+        Return Spiel
+    End Function
+
+    ''' <summary>
+    ''' Starts a timer that, once a window of type T is shown, stops and hands the window to Zug.
+    ''' </summary>
+    Function Sobald(Of T As Form)(Zug As Action(Of T)) As Timer
         Dim Takt As New Timer With {.Interval = 20}
         AddHandler Takt.Tick,
             Sub()
-                For Each Offen As Form In Application.OpenForms
-                    If TypeOf Offen Is T AndAlso Offen.Visible Then Spiel = Offen
-                Next
-                If Spiel Is Nothing Then Exit Sub
+                Dim Offen = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(F) F.Visible)
+                If Offen Is Nothing Then Exit Sub
                 Takt.Stop()
-                Zug(Spiel)
-                Spiel.Close()
+                Zug(Offen)
             End Sub
-        Fenster.ListBox2.SelectedIndex = Nr
-        Using Meldungen = MeldungenSchließen()
-            Takt.Start()
-            Fenster.Button2.PerformClick()
-        End Using
-        Takt.Dispose()
-        Return Spiel
+        Takt.Start()
+        Return Takt
     End Function
 
     ''' <summary>
