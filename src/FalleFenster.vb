@@ -34,12 +34,12 @@ Public Class FalleFenster
             With ZahlenStöpsel(c)
                 .AutoSize = False
                 .Width = 38
-                .Height = 22
+                .Height = 25
                 .TextAlign = ContentAlignment.MiddleCenter
                 .Font = Label8.Font
-                ' Five columns of 38 by 22 pixels, e.g. c = 7 gives Left 38, Top 22.
+                ' Five columns of 38 by 25 pixels, e.g. c = 7 gives Left 38, Top 25.
                 .Left = ((c - 1) Mod 5) * 38
-                .Top = Int((c - 1) / 5) * 22
+                .Top = Int((c - 1) / 5) * 25
                 .ForeColor = Color.Lime
                 .BackColor = Color.Transparent
                 .BorderStyle = BorderStyle.FixedSingle

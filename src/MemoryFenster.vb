@@ -116,7 +116,7 @@ Public Class MemoryFenster
                 Karten(i).SizeMode = PictureBoxSizeMode.StretchImage
                 Karten(i).Width = 59 : Karten(i).Height = 59
                 ' Six columns on a 65 pixel pitch; card 8 lands at Left 90, Top 78.
-                Karten(i).Left = (i - 1) Mod 6 * 65 + 25
+                Karten(i).Left = ((i - 1) Mod 6) * 65 + 25
                 Karten(i).Top = Int((i - 1) / 6) * 65 + 13
                 AddHandler Karten(i).Click, AddressOf KarteAufdecken
                 Controls.Add(Karten(i))

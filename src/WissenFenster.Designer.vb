@@ -52,7 +52,7 @@ Partial Class WissenFenster
         Me.Label2.ForeColor = System.Drawing.Color.Lime
         Me.Label2.Location = New System.Drawing.Point(12, 75)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(560, 22)
+        Me.Label2.Size = New System.Drawing.Size(560, 24)
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "Label2"
         '
@@ -64,7 +64,7 @@ Partial Class WissenFenster
         Me.Label3.ForeColor = System.Drawing.Color.Lime
         Me.Label3.Location = New System.Drawing.Point(12, 119)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(560, 22)
+        Me.Label3.Size = New System.Drawing.Size(560, 24)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "Label3"
         '
@@ -76,7 +76,7 @@ Partial Class WissenFenster
         Me.Label4.ForeColor = System.Drawing.Color.Lime
         Me.Label4.Location = New System.Drawing.Point(12, 163)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(560, 22)
+        Me.Label4.Size = New System.Drawing.Size(560, 24)
         Me.Label4.TabIndex = 6
         Me.Label4.Text = "Label4"
         '
@@ -88,7 +88,7 @@ Partial Class WissenFenster
         Me.Label5.ForeColor = System.Drawing.Color.Lime
         Me.Label5.Location = New System.Drawing.Point(12, 207)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(560, 22)
+        Me.Label5.Size = New System.Drawing.Size(560, 24)
         Me.Label5.TabIndex = 7
         Me.Label5.Text = "Label5"
         '

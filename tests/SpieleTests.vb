@@ -80,7 +80,13 @@ Public Class SpieleTests
 
     <Fact>
     Sub MemoryAllePaareGefunden()
-        Gewinnen(Of MemoryFenster)(5, AddressOf AllePaareAufdecken)
+        Dim Karten As PictureBox() = Feld(Gewinnen(Of MemoryFenster)(5, AddressOf AllePaareAufdecken), "Karten")
+        ' The 24 cards lie side by side, none over another.
+        For i = 1 To 24
+            For j = i + 1 To 24
+                Assert.False(Karten(i).Bounds.IntersectsWith(Karten(j).Bounds))
+            Next
+        Next
     End Sub
 
     Friend Shared Sub AllePaareAufdecken(F As MemoryFenster)
