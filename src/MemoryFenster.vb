@@ -56,7 +56,7 @@ Public Class MemoryFenster
 
     Sub Auswertung()
         Dim Zufall As Integer : Dim Punkte(10) As Boolean
-        Timer1.Enabled = False : Timer2.Enabled = False
+        Timer1.Enabled = False : Timer2.Enabled = False : Timer3.Enabled = False
         For i = 1 To 24 : Karten(i).Enabled = False : Next
         Label9.Visible = True : Label8.Visible = True
         ' The bound is fractional for odd counts, so 5 pairs give 2 draws; repeated draws of the

@@ -10,8 +10,8 @@ Public Class ZusammensteckenFenster
         For i = 1 To 6
             If i <> SpielerNr And SpielerNamen(i) <> "" Then ComboBox1.Items.Add(SpielerNamen(i))
         Next
-        ComboBox1.Items.Add("Zufälliges Sternzeichen")
         ComboBox1.Text = "Zufälliges Sternzeichen"
+        ComboBox1.Items.Add("Zufälliges Sternzeichen")
         ComboBox1.Enabled = True
         Label3.Text = "Ihr Sternzeichen:" & vbCrLf & Sternzeichen(SpielerNr)
         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/generatoren/" & Sternzeichen(SpielerNr) & ".ico")

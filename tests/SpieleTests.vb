@@ -21,7 +21,13 @@ Public Class SpieleTests
         Gewinnen(Of FalleFenster)(1,
             Sub(F)
                 Dim Stöpsel As Label() = Feld(F, "ZahlenStöpsel")
-                For Each Nächster In Stöpsel.Skip(1).OrderBy(Function(S) CInt(S.Tag))
+                Dim Reihe = Stöpsel.Skip(1).OrderBy(Function(S) CInt(S.Tag)).ToList()
+                ' Two wrong numbers clicked in quick succession are both covered again.
+                F.StöpselKlick(Reihe(19), EventArgs.Empty)
+                F.StöpselKlick(Reihe(18), EventArgs.Empty)
+                Auslösen(F, "Timer2_Tick")
+                Assert.All(Reihe, Sub(S) Assert.Equal("x", S.Text))
+                For Each Nächster In Reihe
                     F.StöpselKlick(Nächster, EventArgs.Empty)
                 Next
             End Sub)
@@ -167,5 +173,14 @@ Public Class SpieleTests
         Dim Spiel = Gewinnen(Of ZusammensteckenFenster)(12, Sub(F) F.ComboBox1.SelectedItem = "Bernd", "Anna", "Widder", "Bernd", "Krebs")
         Assert.Contains("Krebs", Spiel.Label4.Text)
         Assert.Contains("Widder", Spiel.Label3.Text)
+        ' The random entry that the list shows on opening is drawn only when the player picks it.
+        Using Fenster = Hauptfenster("Anna", "Widder")
+            Spielen(Of ZusammensteckenFenster)(Fenster, 12,
+                Sub(F)
+                    Assert.Equal("", F.Label4.Text)
+                    F.ComboBox1.SelectedItem = "Zufälliges Sternzeichen"
+                    Assert.True(F.Button2.Enabled)
+                End Sub)
+        End Using
     End Sub
 End Class
