@@ -74,7 +74,7 @@ Public Class FalleFenster
 
     Sub StöpselKlick(sender As Object, e As EventArgs)
         ' A number still shown from the click before is covered before Index moves on.
-        If Timer2.Enabled Then ZahlenStöpsel(Index).Text = "x" : Timer2.Enabled = False
+        If Timer2.Enabled Then Timer2_Tick(Timer2, EventArgs.Empty)
         For c As Integer = 1 To 20
             If sender Is ZahlenStöpsel(c) Then
                 Index = c
