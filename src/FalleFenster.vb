@@ -51,7 +51,7 @@ Public Class FalleFenster
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Zeit -= 1
-        Label2.Text = Zahl & ChrW(13) & ChrW(10) & Zeit
+        Label2.Text = Zahl & vbCrLf & Zeit
         ' Starting at 99, this is reached after 99 one-second ticks.
         If Zeit = 0 Then                                             'Vorzeitiges Auswerten der Fallensituation bei Zeitablauf
             Auswertung()
@@ -85,7 +85,7 @@ Public Class FalleFenster
         If Val(ZahlenStöpsel(Index).Tag) = Zahl Then                 'Wenn die Zahl stimmt, dann soll diese verschwinden, ansonsten wird sie nur kurz aufgedeckt
             ZahlenStöpsel(Index).Visible = False
             Zahl += 1
-            Label2.Text = Zahl & ChrW(13) & ChrW(10) & Zeit
+            Label2.Text = Zahl & vbCrLf & Zeit
             If Zahl = 21 Then                                        'Wenn die 20 Zahlen weg sind, dann kann man ausrechnen, wie viele PUnkte man erhält
                 Auswertung()
             End If
@@ -115,7 +115,7 @@ Public Class FalleFenster
         Tag = ""
         For c As Integer = 1 To 10
             If Punkte(c) = True Then
-                Label8.Text &= ChPunkte(c) & ChrW(13) & ChrW(10)
+                Label8.Text &= ChPunkte(c) & vbCrLf
                 Tag &= "T"
             Else
                 Tag &= "F"

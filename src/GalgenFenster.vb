@@ -77,9 +77,9 @@ Public Class GalgenFenster
         Button1.Enabled = False
         Button2.Enabled = True
         If FehlerPunkte < 11 Then
-            ' Integer assignment rounds the product, so a 6-letter word gives 0.3846 × 20 ≈ 7.7,
+            ' Integer assignment rounds the product, so a 6-letter word gives 10 / 26 × 20 ≈ 7.7,
             ' which becomes 8 draws, and a 13-letter word gives 5. An empty word gives 10.
-            PunkteAnzahl = 0.38461538461538464 * (26 - Len(TafelWort))
+            PunkteAnzahl = 10 / 26 * (26 - Len(TafelWort))
             If PunkteAnzahl = 0 Then PunkteAnzahl = 1
             ' Draws can hit the same index more than once, so fewer distinct points than
             ' PunkteAnzahl may be awarded.

@@ -1307,7 +1307,7 @@ Public Class HoroskopDateiFenster
         ' ZahlZuSternzeichen returns for the current sign number. Vorhersage is called fresh for
         ' every entry, so the same saying can appear more than once within one sign.
         Ini.WertSchreiben(ZahlZuSternzeichen(SternZeichenZahl), "Deutung" & HoroskopZahl, Vorhersage)
-        ' 0.008138020833333334 is 100 / 12288. That spreads the 12 × 1024 entries over the
+        ' 100 / 12288 spreads the 12 × 1024 entries over the
         ' progress bar's default range of 0 to 100, since the designer sets no Maximum. The
         ' bracket counts the entries written so far, this one included. Sign 1, entry 0 gives 1,
         ' which scales to about 0.008 and shows as 0. Sign 7, entry 0 gives 6145, about 50.01,
@@ -1315,7 +1315,7 @@ Public Class HoroskopDateiFenster
         ' Integer on assignment, so the last step lands on exactly 100 and stays inside the range
         ' the Value setter enforces. If the entry count or the bar's Maximum changes, this factor
         ' has to change with it.
-        ProgressBar1.Value = 0.008138020833333334 * ((SternZeichenZahl - 1) * 1024 + HoroskopZahl + 1)
+        ProgressBar1.Value = 100 / 12288 * ((SternZeichenZahl - 1) * 1024 + HoroskopZahl + 1)
     End Sub
 
     ''' <summary>

@@ -123,7 +123,7 @@ Public Class PlanetenSchießenFenster
 
         Dim Zielübereinstimmung As Integer
         Dim AbstandZumZiel As Integer
-        For I = 1 To 49
+        For I = 1 To 8
             If sender Is Ziele(I) Then
                 Zielübereinstimmung = I
                 Exit For
