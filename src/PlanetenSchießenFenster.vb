@@ -5,8 +5,6 @@ Public Class PlanetenSchießenFenster
     ''' </summary>
     Dim Ziele(8) As PictureBox
     Dim Munition As Integer
-    Dim CurserX As Integer
-    Dim CurserY As Integer
     Dim Geladen As Boolean
     Dim Ziel As Integer
     Dim Punkte As Integer

@@ -34,7 +34,7 @@ Public Class SchätzenFenster
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim ChPunkte(10) As Boolean
-        Dim Rueckgabe, Differenz As Integer
+        Dim Differenz As Integer
         Dim Zaehler As Double
 
         Ini.Pfad = My.Application.Info.DirectoryPath & "/data/charaktere.ini"
